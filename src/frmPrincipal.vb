@@ -39,6 +39,13 @@ Public Class frmPrincipal
         Me.CargarPermisos()
     End Sub
 
+    ''' <summary>
+    ''' Loads the employee's restrictions; with no employee there is nothing to load.
+    ''' </summary>
+    Private Sub CargarPermisos()
+        If _empAcceso IsNot Nothing Then _empAcceso.ObtenerListaRestricciones(bd)
+    End Sub
+
     Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel3.Paint
     End Sub
 
@@ -86,9 +93,9 @@ Public Class frmPrincipal
         End If
 
         'Tipo de producto Elaborado o Generico.
-        frTipoProducto.Visible = True
-        ' The chooser takes Panel4's position and size so that it covers the button grid
-        ' completely.
+        frTipoProducto.Visible = False
+        ' The chooser starts hidden; it takes Panel4's position and size so that, once
+        ' cmdProductos shows it, it covers the button grid completely.
         frTipoProducto.Location = Panel4.Location
         frTipoProducto.Size = Panel4.Size
 
