@@ -5,7 +5,6 @@
 ''' </summary>
 Module Inicio
     Sub Main(ByVal args As String())
-        Application.EnableVisualStyles()
         Dim bd = ConexionBD.ConexionBD.AbrirConexion()
         Dim ut As New Utilidades.Utilidades1(bd.conexion, "<usuario>", "<contraseña>", "<clave>", Application.StartupPath)
         Dim empleado As Integer = If(args.Length > 0 AndAlso IsNumeric(args(0)), CInt(args(0)), 1)
