@@ -13,7 +13,7 @@ Namespace Global.Avisos
             MaximizeBox = False
             MinimizeBox = False
             Dim lblMensaje As New Label With {.Text = mensaje, .Location = New Point(12, 12), .Size = New Size(336, 50)}
-            Dim cmdAceptar As New Button With {.Text = "Aceptar", .Location = New Point(270, 80), .DialogResult = DialogResult.OK}
+            Dim cmdAceptar As New Button With {.Text = "Aceptar", .Location = New Point(270, 80)}
             AddHandler cmdAceptar.Click, Sub() Close()
             Controls.Add(lblMensaje)
             Controls.Add(cmdAceptar)
