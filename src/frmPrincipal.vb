@@ -100,7 +100,7 @@ Public Class frmPrincipal
         frTipoProducto.Size = Panel4.Size
 
 
-        If _tipoDocumento.Length > 20 Then
+        If _tipoDocumento.Length >= 20 Then
             'R.Eq
             If _tipoDocumento.ToLower() = "maestro de productos" Then
                 Me.cmdRecargoEquiv.Visible = True
@@ -197,6 +197,7 @@ Public Class frmPrincipal
         If _empAcceso.ListaRestricciones.Contains(vbPermiso) Then
             Dim f As New Avisos.frmPermisoDenegado(False)
             f.ShowDialog()
+            f.Dispose()
             bResul = False
         End If
         Return bResul
@@ -316,7 +317,7 @@ Public Class frmPrincipal
     End Function
 
     Private Sub cmdProductoElaborado_Click(sender As Object, e As EventArgs) Handles cmdProductoElaborado.Click
-        Dim F As Productos.frmPrincipal = Productos.frmPrincipal.Instance(bd, _ut, _empAcceso, False, False)
+        Dim F As Productos.frmPrincipal = Productos.frmPrincipal.Instance(bd, _ut, _empAcceso, False, True)
         F.Show()
     End Sub
 

@@ -175,6 +175,7 @@ Public Class frmPrincipalSolverDR
                 If empAcceso.ListaRestricciones.Contains(restAct) Then
                     Dim f33 As New Avisos.frmPermisoDenegado(True)
                     f33.ShowDialog()
+                    f33.Dispose()
                     res = False
                 End If
             End If
