@@ -119,8 +119,8 @@ Public Class frmPrincipalSolverDR
             ' product-type panel is shown, and its two buttons open the screen without a second
             ' permission check.
             If UCase(bd.conexion.ConnectionString).Contains("JALLERA") Then
-                Dim f9 As Productos.frmPrincipal = Productos.frmPrincipal.Instance(bd, ut, empAcceso, False, False)
-                f9.Show()
+                Dim f As Productos.frmPrincipal = Productos.frmPrincipal.Instance(bd, ut, empAcceso, False, False)
+                f.Show()
             Else
                 frTipoProducto.Visible = True
             End If
@@ -132,32 +132,32 @@ Public Class frmPrincipalSolverDR
 
     Private Sub cmdServicios_Click(sender As Object, e As EventArgs) Handles cmdServicios.Click
         If PermisosAbrirVentana(sender.Tag) Then
-            Dim f8 As Servicios.frmPrincipal = Servicios.frmPrincipal.Instance(bd, ut, False)
-            f8.Show()
+            Dim f As Servicios.frmPrincipal = Servicios.frmPrincipal.Instance(bd, ut, False)
+            f.Show()
         End If
 
     End Sub
 
     Private Sub cmdProveedores_Click(sender As Object, e As EventArgs) Handles cmdProveedores.Click
         If PermisosAbrirVentana(sender.Tag) Then
-            Dim f7 As Proveedores.frmPrincipal = Proveedores.frmPrincipal.Instance(bd, ut, empAcceso, False)
-            f7.Show()
+            Dim f As Proveedores.frmPrincipal = Proveedores.frmPrincipal.Instance(bd, ut, empAcceso, False)
+            f.Show()
         End If
 
     End Sub
 
     Private Sub cmdEmpleados_Click(sender As Object, e As EventArgs) Handles cmdEmpleados.Click
         If PermisosAbrirVentana(sender.Tag) Then
-            Dim f6 As Empleados.frmPrincipal = Empleados.frmPrincipal.Instance(bd, ut, False)
-            f6.Show()
+            Dim f As Empleados.frmPrincipal = Empleados.frmPrincipal.Instance(bd, ut, False)
+            f.Show()
         End If
 
     End Sub
 
     Private Sub cmdSecciones_Click(sender As Object, e As EventArgs) Handles cmdSecciones.Click
         If PermisosAbrirVentana(sender.Tag) Then
-            Dim f1 As Secciones.frmPrincipal = Secciones.frmPrincipal.Instance(bd, ut)
-            f1.Show()
+            Dim f As Secciones.frmPrincipal = Secciones.frmPrincipal.Instance(bd, ut)
+            f.Show()
         End If
 
     End Sub
@@ -173,9 +173,9 @@ Public Class frmPrincipalSolverDR
             If empAcceso.ListaRestricciones IsNot Nothing Then
                 Dim restAct As New PermisosEmpleado.Permisos("Mantenimiento", "Clientes", acceso)
                 If empAcceso.ListaRestricciones.Contains(restAct) Then
-                    Dim f33 As New Avisos.frmPermisoDenegado(True)
-                    f33.ShowDialog()
-                    f33.Dispose()
+                    Dim f As New Avisos.frmPermisoDenegado(True)
+                    f.ShowDialog()
+                    f.Dispose()
                     res = False
                 End If
             End If
@@ -188,11 +188,11 @@ Public Class frmPrincipalSolverDR
             ' The connection string decides between the ClientesDR and Clientes client screens;
             ' both get the same arguments.
             If UCase(bd.conexion.ConnectionString).Contains("JALLERA") Then
-                Dim f14 As ClientesDR.frmClientes = ClientesDR.frmClientes.Instance(bd, ut, empAcceso, True, 2, "")
-                f14.Show()
+                Dim f As ClientesDR.frmClientes = ClientesDR.frmClientes.Instance(bd, ut, empAcceso, True, 2, "")
+                f.Show()
             Else
-                Dim f14 As Clientes.frmClientes = Clientes.frmClientes.Instance(bd, ut, empAcceso, True, 2, "")
-                f14.Show()
+                Dim f As Clientes.frmClientes = Clientes.frmClientes.Instance(bd, ut, empAcceso, True, 2, "")
+                f.Show()
             End If
 
         End If
@@ -233,8 +233,8 @@ Public Class frmPrincipalSolverDR
 
     Private Sub cmdTarifas_Click(sender As Object, e As EventArgs) Handles cmdTarifas.Click
         If PermisosAbrirVentana(sender.Tag) Then
-            Dim f11 As Tarifas.frmPrincipal = Tarifas.frmPrincipal.Instance(bd, ut, empAcceso)
-            f11.Show()
+            Dim f As Tarifas.frmPrincipal = Tarifas.frmPrincipal.Instance(bd, ut, empAcceso)
+            f.Show()
         End If
 
 
