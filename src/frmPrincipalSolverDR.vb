@@ -2,7 +2,7 @@ Public Class frmPrincipalSolverDR
     Private bd As ConexionBD.ConexionBD
     Private empAcceso As PermisosEmpleado.PermisosEmpleado
     Private ut As Utilidades.Utilidades1
-    Dim AgenciaTransporte As String = ""
+    Dim tipoDocumento As String = ""
     Public Sub New(ByVal _bd As ConexionBD.ConexionBD, _ut As Utilidades.Utilidades1, _empAcceso As PermisosEmpleado.PermisosEmpleado)
         bd = _bd
         ut = _ut
@@ -102,10 +102,10 @@ Public Class frmPrincipalSolverDR
         frTipoProducto.Location = Panel4.Location
         frTipoProducto.Size = Panel4.Size
 
-        ' The button is set visible only when AgenciaTransporte equals "recargo-equiv" in any
+        ' The button is set visible only when tipoDocumento equals "recargo-equiv" in any
         ' case; an empty value skips the check.
-        If AgenciaTransporte.Length > 3 Then
-            If AgenciaTransporte.ToLower = "recargo-equiv" Then
+        If tipoDocumento.Length > 3 Then
+            If tipoDocumento.ToLower = "recargo-equiv" Then
                 cmdRecargoEquiv.Visible = True
             End If
         End If
