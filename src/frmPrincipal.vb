@@ -59,7 +59,7 @@ Public Class frmPrincipal
     ''' the form.
     ''' </summary>
     Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        If frTipoProducto.Visible = True Then
+        If frTipoProducto.Visible Then
             frTipoProducto.Visible = False
         Else
             Me.Close()
@@ -139,7 +139,7 @@ Public Class frmPrincipal
         If CheckPermisos(sender.Tag) Then
             ' This test reads the whole connection string rather than _NomBaseDatos, so "TRANS"
             ' anywhere in it, in any case, opens products directly instead of the chooser.
-            If UCase(bd.conexion.ConnectionString).Contains("TRANS") = True Then
+            If UCase(bd.conexion.ConnectionString).Contains("TRANS") Then
                 Dim F As Productos.frmPrincipal = Productos.frmPrincipal.Instance(bd, _ut, _empAcceso, False, False)
                 F.Show()
             Else
